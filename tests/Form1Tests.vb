@@ -12,6 +12,12 @@ Public Class Form1Tests
         Assert.NotNull(f.PictureBox7.Image)
     End Sub
 
+    ' The notice rests just below its container, right of the side bar.
+    Private Shared Sub AssertNoticeOutOfSight(ByVal f As Form1)
+        Assert.True(f.Label6.Top >= f.Label6.Parent.ClientSize.Height)
+        Assert.True(f.PointToClient(f.Label6.Parent.PointToScreen(f.Label6.Location)).X >= f.Panel2.Right)
+    End Sub
+
     <Fact>
     Sub StartShowsTheSavedSkin()
         Ui.Run(Sub()
@@ -59,6 +65,7 @@ Public Class Form1Tests
                    Assert.False(f.Timer3.Enabled)
                    Assert.Equal("", f.Label6.Text)
 
+                   AssertNoticeOutOfSight(f)
                    Click(p.PictureBox3)
                    Ui.WaitFor(Function() Not p.Timer3.Enabled)
                    AssertSkin(f, Color.FromArgb(27, 72, 118))
@@ -70,7 +77,9 @@ Public Class Form1Tests
                                   Return Not f.Timer3.Enabled
                               End Function)
                    Assert.Equal(566 - 24, highest)
+                   Assert.True(highest + f.Label6.Height <= f.Label6.Parent.ClientSize.Height)
                    Assert.Equal(566, f.Label6.Top)
+                   AssertNoticeOutOfSight(f)
                    Assert.Equal(0, LanneTix.Module1.eskertw)
 
                    Ui.Raise(p.PictureBox7, "MouseEnter")

@@ -90,7 +90,8 @@ Public Class pifu
     Private Const WM_NCLBUTTONDOWN = &HA1
 
     ''' <summary>
-    ''' d holds the selected theme, from 1 to 6. Only the swatch clicks change it.
+    ''' d holds the selected theme, from 1 to 6. pifu_Load sets it to the saved theme, and the swatch
+    ''' clicks change it.
     ''' </summary>
     Dim d As Integer = 1
 
@@ -282,8 +283,9 @@ Public Class pifu
 
         ' Label1.Text holds the saved Teri value and is converted to a number for each comparison.
         ' A non-numeric value raises InvalidCastException. A number outside 1 to 6 leaves the
-        ' designer images in place. Only the swatches are set here; the main window is not
-        ' recoloured.
+        ' designer images in place. Only d and the swatches are set here; the main window is not
+        ' recoloured. d starts at the saved theme, so only a different swatch shows the confirmation.
+        d = Label1.Text
         If Label1.Text = 1 Then
 
             PictureBox1.Image = My.Resources._10

@@ -496,7 +496,7 @@ Public Class Kixkene
 
     Private Sub TextBox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox1.KeyDown
         'Clipboard
-        If e.KeyCode = 13 And TextBox1.Text > "" Then
+        If e.KeyCode = Keys.Enter And TextBox1.Text > "" Then
 
             Dim DT As String = AylanK(TextBox1.Text)
 

@@ -463,7 +463,6 @@ Public Class Kixkene
     ''' empty toluk_text the loop does not run and the result stays False.
     ''' </summary>
     Public Function barmu(ByVal toluk_text As String, ByVal izdeydighan_text As String) As Boolean
-        Dim bir_hel_waqitliq As Char
         Dim tirik_tor As Char = CType(izdeydighan_text, System.Char)
         Dim ch_qismi() As Char
         Dim iterator As Integer
@@ -471,9 +470,7 @@ Public Class Kixkene
 
         For iterator = 0 To Len(toluk_text) - 1
             Application.DoEvents()
-            bir_hel_waqitliq = ch_qismi(iterator)
-
-            If bir_hel_waqitliq = tirik_tor Then
+            If ch_qismi(iterator) = tirik_tor Then
                 barmu = True
                 Exit For
             Else
